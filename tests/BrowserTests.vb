@@ -39,4 +39,44 @@ Public Class BrowserTests
         popup.FindElement(By.Id("myModalPopup_btnOK")).Click()
         Assert.False(popup.Displayed)
     End Sub
+
+    <Fact>
+    Public Sub PhoneBoxesAdvanceWhenFull()
+        browser.Driver.Navigate().GoToUrl(PageUrl)
+        browser.Driver.FindElement(By.Id("txtArea")).Click()
+        Dim keyboard As New Interactions.Actions(browser.Driver)
+        keyboard.SendKeys("55").Perform()
+        Assert.Equal("txtArea", FocusedId())
+        keyboard.SendKeys("5123").Perform()
+        Assert.Equal("txtExtension", FocusedId())
+        Assert.Equal("555", browser.Driver.FindElement(By.Id("txtArea")).GetDomProperty("value"))
+        Assert.Equal("123", browser.Driver.FindElement(By.Id("txtPrefix")).GetDomProperty("value"))
+
+        ' Back in a full box, a key that changes nothing leaves the cursor there.
+        browser.Driver.FindElement(By.Id("txtArea")).Click()
+        keyboard.SendKeys(Keys.ArrowLeft).Perform()
+        Assert.Equal("txtArea", FocusedId())
+    End Sub
+
+    <Fact>
+    Public Sub EmptyRequiredFieldBlocksSubmitAndShowsItsMessage()
+        Dim before = Mails().Length
+        Dim values = Form()
+        values.Remove("txtEmail")
+        browser.Fill(values)
+        browser.Driver.ExecuteScript("window.notPosted = true")
+        browser.Driver.FindElement(By.Id("btnSubmit")).Click()
+
+        Dim message = browser.Driver.FindElement(By.Id("RequiredFieldValidator10"))
+        Assert.True(message.Displayed)
+        Assert.Equal("Please enter your e-mail address.", message.Text)
+        Assert.False(browser.Driver.FindElement(By.Id("RequiredFieldValidator1")).Displayed)
+        Assert.Equal(True, browser.Driver.ExecuteScript("return window.notPosted"))
+        Assert.Empty(browser.Driver.FindElements(By.Id("myModalPopup_pnlPopup")))
+        Assert.Equal(before, Mails().Length)
+    End Sub
+
+    Private Function FocusedId() As String
+        Return browser.Driver.SwitchTo().ActiveElement().GetDomProperty("id")
+    End Function
 End Class

@@ -6,7 +6,7 @@ Public Class BrowserTests
     Private Shared Function Form() As Dictionary(Of String, String)
         Return New Dictionary(Of String, String) From {
             {"txtFirstName", "Ann"}, {"txtLastName", "O'Brien & Sons"}, {"txtAddress", "1 Main St"},
-            {"txtAddress2", "Suite 2"}, {"txtCity", "Springfield"}, {"ddlStates", "Illinois"},
+            {"txtAddress2", "Suite 2"}, {"txtCity", "Coeur d'Alène"}, {"ddlStates", "Idaho"},
             {"txtZipcode", "62701"}, {"txtArea", "555"}, {"txtPrefix", "123"}, {"txtExtension", "4567"},
             {"txtEmail", "ann@example.com"}, {"ddlQuestions", "Shipping"}, {"txtQuestion", "Where is my ""blue"" order?"}}
     End Function
@@ -34,6 +34,7 @@ Public Class BrowserTests
         Assert.Matches("(?m)^Subject: Obsalia Fulfillment Center Question", mail)
         Assert.Contains("O&#39;Brien &amp; Sons", mail)
         Assert.Contains("Where is my &quot;blue&quot; order?", mail)
+        Assert.Contains("Coeur d&#39;Al&#232;ne", mail)
         Assert.Contains("555-123-4567", mail)
 
         popup.FindElement(By.Id("myModalPopup_btnOK")).Click()

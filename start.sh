@@ -12,7 +12,7 @@ for file in run/*.pid; do
 done
 /usr/bin/python3 -m aiosmtpd -n -l 127.0.0.1:2525 -c aiosmtpd.handlers.Mailbox run/mail > run/smtp.log 2>&1 &
 echo $! > run/smtp.pid
-PATH=$PWD/stubs:$PATH MONO_IOMAP=all /usr/bin/mono /usr/lib/mono/4.5/fastcgi-mono-server4.exe \
+PATH=$PWD/stubs:$PATH /usr/bin/mono /usr/lib/mono/4.5/fastcgi-mono-server4.exe \
     /applications=/:"$PWD/src" /socket=tcp:127.0.0.1:9000 > run/fastcgi.log 2>&1 &
 echo $! > run/fastcgi.pid
 nginx -p "$PWD/" -c nginx.conf -e run/nginx-error.log

@@ -5,7 +5,7 @@
 set -e
 cd "$(dirname "$0")"
 dotnet build src/App.vbproj -nologo -v q
-mkdir -p run/nginx
+mkdir -p run
 for file in run/*.pid; do
     pid=$(cat "$file" 2>/dev/null) && kill "$pid" 2>/dev/null && while kill -0 "$pid" 2>/dev/null; do sleep 0.2; done
     rm -f "$file"

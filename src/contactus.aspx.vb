@@ -23,17 +23,13 @@ Partial Class mobile_Obsalia_contactus
 
     Protected Sub btnSubmit_Click(ByVal sender As Object, ByVal e As EventArgs)
         Using MyMailMessage As New MailMessage()
-            Dim title As String = String.Empty
             Dim MailDef As New MailDefinition
-            Dim ec As New Control
 
             'add the sender
             MyMailMessage.From = New MailAddress(txtEmail.Text.Trim(), txtFirstName.Text.Trim() & " " & txtLastName.Text.Trim())
 
             'add the receipent
-            MyMailMessage.To.Add(New MailAddress(ConfigurationManager.AppSettings("ContactUSEmail").ToString(), "Obsalia Fulfillment Center"))
-
-            title = ConfigurationManager.AppSettings("ContactUsEmail")
+            MyMailMessage.To.Add(New MailAddress(ConfigurationManager.AppSettings("ContactUsEmail"), "Obsalia Fulfillment Center"))
 
             'add the email title in the subject field
             MyMailMessage.Subject = "Obsalia Fulfillment Center Question"
@@ -62,7 +58,7 @@ Partial Class mobile_Obsalia_contactus
 
             ' This message is used only for its rendered body and is never sent. The empty control
             ' lets the "~/" body path resolve.
-            Dim message As MailMessage = MailDef.CreateMailMessage(title, listEmail, ec)
+            Dim message As MailMessage = MailDef.CreateMailMessage(ConfigurationManager.AppSettings("ContactUsEmail"), listEmail, New Control)
 
             'Create the HTML view and assign content to the MyMailMessage.AlternateViews property
             Dim myView As AlternateView = AlternateView.CreateAlternateViewFromString(message.Body, Nothing, System.Net.Mime.MediaTypeNames.Text.Html)

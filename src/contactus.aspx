@@ -135,7 +135,7 @@
     </div>
     <div>
         <asp:TextBox ID="txtQuestion" runat="server" TextMode="MultiLine" Rows="5" />
-        <ajaxToolkit:TextBoxWatermarkExtender ID="tbwFirstName" runat="server" TargetControlID="txtQuestion" WatermarkText="Your question" />
+        <ajaxToolkit:TextBoxWatermarkExtender ID="tbwQuestion" runat="server" TargetControlID="txtQuestion" WatermarkText="Your question" />
         <asp:RequiredFieldValidator ID="RequiredFieldValidator12" runat="server" ControlToValidate="txtQuestion" ErrorMessage="Please enter your question." Display="None" />
         <ajaxToolkit:ValidatorCalloutExtender ID="ValidatorCalloutExtender12" runat="server" TargetControlID="RequiredFieldValidator12" />
     </div>

@@ -410,13 +410,13 @@ Partial Public Class mobile_Obsalia_contactus
     Protected WithEvents txtQuestion As Global.System.Web.UI.WebControls.TextBox
     
     '''<summary>
-    '''tbwFirstName control.
+    '''tbwQuestion control.
     '''</summary>
     '''<remarks>
     '''Auto-generated field.
     '''To modify move field declaration from designer file to code-behind file.
     '''</remarks>
-    Protected WithEvents tbwFirstName As Global.AjaxControlToolkit.TextBoxWatermarkExtender
+    Protected WithEvents tbwQuestion As Global.AjaxControlToolkit.TextBoxWatermarkExtender
     
     '''<summary>
     '''RequiredFieldValidator12 control.
